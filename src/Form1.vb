@@ -6,8 +6,8 @@ Public Class Form1
 
     Dim appPath As String = Application.StartupPath
     ''' <summary>
-    ''' These three values are read from My.Settings once, when the form is created. Every URL below
-    ''' uses these fields, so a setting saved later takes effect only after they are reassigned.
+    ''' These three values are read from My.Settings when the form is created, and each again after
+    ''' its Client Settings dialog closes. Every URL below uses these fields.
     ''' </summary>
     Public serverPort As String = My.Settings.ServerPort
     Public serverBaseDir As String = My.Settings.ServerBaseDirectory
@@ -22,9 +22,9 @@ Public Class Form1
         ' Navigate to app home page
         Try
             WebBrowser1.Navigate(serverAddress + ":" + serverPort + serverBaseDir + "\app.php?p=menu")
+            ' Navigate returns once loading has started, so ask the server for the page as well
+            Net.WebRequest.Create(serverAddress + ":" + serverPort + serverBaseDir + "\app.php?p=menu").GetResponse().Close()
         Catch
-            ' Navigate returns once loading has started, so this message appears only when the
-            ' call itself throws.
             MsgBox("Cannot connect to PresPlan Server. Please check your configuration settings.")
         End Try
     End Sub
@@ -48,22 +48,24 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' ShowDialog blocks until the dialog closes, and the URL fields are not reread here
-    ''' afterwards.
+    ''' ShowDialog blocks until the dialog closes, and the URL field is reread here afterwards.
     ''' </summary>
     Private Sub PortToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PortToolStripMenuItem.Click
         ' Show the port settings dialog
         portConfig.ShowDialog()
+        serverPort = My.Settings.ServerPort
     End Sub
 
     Private Sub BaseDirectoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BaseDirectoryToolStripMenuItem.Click
         ' Show the base directory settings dialog
         baseDirConfig.ShowDialog()
+        serverBaseDir = My.Settings.ServerBaseDirectory
     End Sub
 
     Private Sub ServerAddressToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ServerAddressToolStripMenuItem.Click
         ' Show the server address settings dialog
         serverAddrConfig.ShowDialog()
+        serverAddress = My.Settings.ServerAddress
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
