@@ -31,7 +31,7 @@ Partial Class Form1
         Me.PresPlanToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.WindowsClientToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HomeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EventsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VehiclesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ClientSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PortToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BaseDirectoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -44,7 +44,7 @@ Partial Class Form1
         Me.ToDoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AddToToDoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ViewToDoListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EventsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EventsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ViewUpcomingEventsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AddAnEventToTheEventDiaryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ViewEventDiaryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -77,7 +77,7 @@ Partial Class Form1
         '
         'PresPlanToolStripMenuItem
         '
-        Me.PresPlanToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HomeToolStripMenuItem, Me.EventsToolStripMenuItem, Me.PartsToolStripMenuItem, Me.ToDoToolStripMenuItem, Me.EventsToolStripMenuItem1})
+        Me.PresPlanToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HomeToolStripMenuItem, Me.VehiclesToolStripMenuItem, Me.PartsToolStripMenuItem, Me.ToDoToolStripMenuItem, Me.EventsToolStripMenuItem})
         Me.PresPlanToolStripMenuItem.Name = "PresPlanToolStripMenuItem"
         Me.PresPlanToolStripMenuItem.Size = New System.Drawing.Size(64, 20)
         Me.PresPlanToolStripMenuItem.Text = "PresPlan"
@@ -114,12 +114,12 @@ Partial Class Form1
         Me.HomeToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
         Me.HomeToolStripMenuItem.Text = "Main Menu"
         '
-        'EventsToolStripMenuItem
+        'VehiclesToolStripMenuItem
         '
-        Me.EventsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddVehicleToolStripMenuItem, Me.ViewVehiclesToolStripMenuItem})
-        Me.EventsToolStripMenuItem.Name = "EventsToolStripMenuItem"
-        Me.EventsToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
-        Me.EventsToolStripMenuItem.Text = "Vehicles"
+        Me.VehiclesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddVehicleToolStripMenuItem, Me.ViewVehiclesToolStripMenuItem})
+        Me.VehiclesToolStripMenuItem.Name = "VehiclesToolStripMenuItem"
+        Me.VehiclesToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.VehiclesToolStripMenuItem.Text = "Vehicles"
         '
         'ClientSettingsToolStripMenuItem
         '
@@ -196,12 +196,12 @@ Partial Class Form1
         Me.ViewToDoListToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
         Me.ViewToDoListToolStripMenuItem.Text = "View to do list"
         '
-        'EventsToolStripMenuItem1
+        'EventsToolStripMenuItem
         '
-        Me.EventsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ViewUpcomingEventsToolStripMenuItem, Me.AddAnEventToTheEventDiaryToolStripMenuItem, Me.ViewEventDiaryToolStripMenuItem})
-        Me.EventsToolStripMenuItem1.Name = "EventsToolStripMenuItem1"
-        Me.EventsToolStripMenuItem1.Size = New System.Drawing.Size(180, 22)
-        Me.EventsToolStripMenuItem1.Text = "Events"
+        Me.EventsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ViewUpcomingEventsToolStripMenuItem, Me.AddAnEventToTheEventDiaryToolStripMenuItem, Me.ViewEventDiaryToolStripMenuItem})
+        Me.EventsToolStripMenuItem.Name = "EventsToolStripMenuItem"
+        Me.EventsToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.EventsToolStripMenuItem.Text = "Events"
         '
         'ViewUpcomingEventsToolStripMenuItem
         '
@@ -276,7 +276,7 @@ Partial Class Form1
     Friend WithEvents PresPlanToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents WindowsClientToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents HomeToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents EventsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VehiclesToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ClientSettingsToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents PortToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents BaseDirectoryToolStripMenuItem As ToolStripMenuItem
@@ -289,7 +289,7 @@ Partial Class Form1
     Friend WithEvents ToDoToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AddToToDoToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ViewToDoListToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents EventsToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents EventsToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ViewUpcomingEventsToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AddAnEventToTheEventDiaryToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ViewEventDiaryToolStripMenuItem As ToolStripMenuItem

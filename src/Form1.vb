@@ -39,7 +39,7 @@ Public Class Form1
         WebBrowser1.Navigate(serverAddress + ":" + serverPort + serverBaseDir + "\app.php?p=about")
     End Sub
 
-    Private Sub EventsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EventsToolStripMenuItem.Click
+    Private Sub VehiclesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VehiclesToolStripMenuItem.Click
 
     End Sub
 
