@@ -1,5 +1,5 @@
 ''' <summary>
-''' The client's jobs, through Form1 as My.Application makes it. Each test starts from a client with no
+''' What the client does, through Form1 as My.Application makes it. Each test starts from a client with no
 ''' saved settings and the PresPlan Server stand-in answering at port 18080, set through the client's
 ''' own settings.
 ''' </summary>
